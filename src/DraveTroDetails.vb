@@ -240,6 +240,9 @@ Public Class DraveTroDetails
             ' Only the message and the step marker survive, for example "Error At: D6 Error :
             ' ...". The original exception type and stack are not kept.
             Throw New ApplicationException("Error At: " & tblname & " Error : " & ex.Message)
+        Finally
+            ' The report holds its data in the DataSet, so the connection is closed on both paths.
+            If Con IsNot Nothing Then Con.Close()
         End Try
 
         Return objReturn
