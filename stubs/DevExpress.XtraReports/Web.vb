@@ -33,7 +33,7 @@ Namespace DevExpress.XtraReports.Web
             If Report Is Nothing Then Return
             For Each band In Report.Bands.OrderBy(Function(b) Array.IndexOf(PrintOrder, b.GetType()))
                 If TypeOf band Is DetailBand AndAlso Report.DataSource IsNot Nothing Then
-                    For Each row As DataRow In DetailTable().Rows
+                    For Each row As DataRow In DirectCast(Report.DataSource, DataSet).Tables(Report.DataMember).Rows
                         RenderBand(writer, band, row)
                     Next
                 Else
@@ -41,12 +41,6 @@ Namespace DevExpress.XtraReports.Web
                 End If
             Next
         End Sub
-
-        Private Function DetailTable() As DataTable
-            If TypeOf Report.DataSource Is DataTable Then Return DirectCast(Report.DataSource, DataTable)
-            Dim tables = DirectCast(Report.DataSource, DataSet).Tables
-            Return If(String.IsNullOrEmpty(Report.DataMember), tables(0), tables(Report.DataMember))
-        End Function
 
         Private Sub RenderBand(ByVal writer As HtmlTextWriter, ByVal band As Band, ByVal row As DataRow)
             writer.Write("<div class=""" & band.GetType().Name & """>")
