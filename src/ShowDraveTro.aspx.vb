@@ -23,11 +23,12 @@ Partial Public Class ShowDraveTro
                 .Mode = Me.ViewState("Mode")
                 .Type = "TransferOut"
                 ' Set last, so any exception above leaves the viewer without this report; the
-                ' message is kept only in _err.
+                ' message is shown in the form in its place.
                 rptViewer.Report = .CreatePrint
             End With
 
         Catch ex As Exception : _err = ex.Message
+            frmPrint.Controls.Add(New System.Web.UI.LiteralControl(Server.HtmlEncode(_err)))
         End Try
     End Sub
 

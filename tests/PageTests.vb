@@ -27,5 +27,6 @@ Public Class PageTests
         html = GetPage()
         Assert.Contains("id=""rptViewer""", html)
         Assert.DoesNotContain("Issue Details On", html)
+        Assert.Contains("Error At: ", html)
     End Sub
 End Class
