@@ -24,7 +24,6 @@ Imports WHelp = Fennoren.Web.Help.Helper
 Public Class DraveTroDetails
     Implements ITOPrint
     Dim Con As System.Data.Common.DbConnection
-    Dim Cmd As System.Data.Common.DbCommand
 
     ''' <summary>
     ''' Returns the filled RTOPrint4Details report as Object. Any failure is rethrown, so
@@ -32,10 +31,9 @@ Public Class DraveTroDetails
     ''' </summary>
     Public Function CreatePrint() As Object Implements ITOPrint.CreatePrint
         Dim StoreBrandName, ToStoreBrandName, ClientName As String
-        Dim ToStoreName, FromStoreName, FromAddress1, FromAddress2, FromAddress3, FromDLNumber, ToRefFormLandLine, FromLandLine, FromTINNumber As String
+        Dim ToStoreName, FromStoreName, FromAddress1, FromAddress2, FromAddress3, FromDLNumber, FromLandLine, FromTINNumber As String
         Dim ToAddress1, ToAddress2, ToAddress3, ToDLNumber, ToStoreLandLine, ToTINNumber As String
         Dim ToIssueName As String
-        Dim step1 As String
         Dim objReturn As Object
         ' Step marker. The Catch block reports the last marker reached, so moving a marker
         ' changes which step an error message names.
@@ -45,15 +43,11 @@ Public Class DraveTroDetails
             Dim docResult As XmlDocument
             Dim dsData As DataSet
             Dim strData As String
-            Dim strQuery, checkCondition As String
 
-            Dim objPrint As New DraveTroDetails
             Dim dicPrimaryKey As Hashtable
-            Dim dsDetail As DataSet
 
             '\\ Open connection 
 
-            Dim strImagePath, strReportPath As String
             Con = WHelp.GetConnection
             ' The helper may hand back an already open connection, so Open is called only when
             ' it is not open.
@@ -68,12 +62,6 @@ Public Class DraveTroDetails
 
             Dim strQtyPrecision As String = WHelp.GetPrecision4XtraReportQty(Con, False, Me.Print_StoreCode, False, Nothing, False, Nothing)
 
-
-            Dim strRefNo As String
-            Dim intRefFromStoreCode As Integer
-            ' Series and number are joined with no separator, so "A" and 12 give "A12".
-            strRefNo = Print_TransactionSeries & Print_TransactionNumber
-            intRefFromStoreCode = Print_StoreCode
 
             tblname = "D3"
             dicPrimaryKey = New Hashtable
@@ -123,7 +111,6 @@ Public Class DraveTroDetails
             FromLandLine = nodHeader.Attributes.GetNamedItem("LandLine").Value
             ClientName = Setup.GetClientName(Con)
             FromStoreName = nodHeader.Attributes.GetNamedItem("StoreName").Value
-            FromStoreName = nodHeader.Attributes.GetNamedItem("StoreName").Value
             FromTINNumber = nodHeader.Attributes.GetNamedItem("TINNumber").Value
             FromDLNumber = nodHeader.Attributes.GetNamedItem("DLNumber").Value
             StoreBrandName = nodHeader.Attributes.GetNamedItem("StoreBrandName").Value
@@ -158,8 +145,7 @@ Public Class DraveTroDetails
             ToStoreLandLine = nodHeader.Attributes.GetNamedItem("LandLine").Value
             ToStoreBrandName = nodHeader.Attributes.GetNamedItem("StoreBrandName").Value
 
-            Dim objFormHeaderDetail, objFormHeaderCopy As XmlNode
-            Dim strFormHeaderDetail, strFormHeaderCopy, strFormGenHead1, strFormGenHead2, strFormGenHead3, strFooter2 As String
+            Dim objFormHeaderCopy As XmlNode
             tblname = "D10"
             ' Unlike the sender, the receiver falls back to its own store name rather than the
             ' client name.
@@ -208,7 +194,6 @@ Public Class DraveTroDetails
             objRTOPrint4Details.DataMember = "ProductDetail"
 
             tblname = "D13"
-            Dim intCount As Integer = dsData.Tables(0).Rows.Count
             Dim TotalMRP As Double
             Dim TotalCostPrice As Double
             Dim dr As DataRow
