@@ -37,7 +37,7 @@ Public Class DraveTroDetails
         Dim objReturn As Object
         ' Step marker. The Catch block reports the last marker reached, so moving a marker
         ' changes which step an error message names.
-        Dim tblname = "D1"
+        Dim strStep = "D1"
         Try
 
             Dim docResult As XmlDocument
@@ -54,7 +54,7 @@ Public Class DraveTroDetails
             If Con.State <> ConnectionState.Open Then
                 Con.Open()
             End If
-            tblname = "D2"
+            strStep = "D2"
 
             ' Store takes a filter text, not a bare code, for example "StoreCode=12".
             Dim storeclass As New Store("StoreCode=" & Me.Print_StoreCode, Con)
@@ -63,7 +63,7 @@ Public Class DraveTroDetails
             Dim strQtyPrecision As String = WHelp.GetPrecision4XtraReportQty(Con, False, Me.Print_StoreCode, False, Nothing, False, Nothing)
 
 
-            tblname = "D3"
+            strStep = "D3"
             dicPrimaryKey = New Hashtable
             dicPrimaryKey.Add("ToDate", Print_TransactionDate)
             dicPrimaryKey.Add("ToNumber", Print_TransactionNumber)
@@ -73,7 +73,7 @@ Public Class DraveTroDetails
             Dim strCopy = ToPrintHelper.GetTransferOutCopyHeader4Print(Con, dicPrimaryKey, strPrecision, strQtyPrecision)
 
 
-            tblname = "D3"
+            strStep = "D3"
             ' The keys already exist from the header call. The indexer overwrites them,
             ' whereas a second Hashtable.Add on the same key would throw ArgumentException.
             dicPrimaryKey("ToDate") = Print_TransactionDate
@@ -83,8 +83,8 @@ Public Class DraveTroDetails
             dicPrimaryKey("ToSeries") = Print_TransactionSeries
             strData = ToPrintHelper.GetTransferOutCopyDetail4Print(Con, dicPrimaryKey, 0, strPrecision, strQtyPrecision)
 
-            tblname = "D4"
-            tblname = "D5"
+            strStep = "D4"
+            strStep = "D5"
             '\\ Get From Store details.
 
             Dim strHeaderXML As String
@@ -100,7 +100,7 @@ Public Class DraveTroDetails
                 Throw New ApplicationException(strHeaderXML & "-ssp_GetStoreDetails4PrintOut")
             End If
 
-            tblname = "D6"
+            strStep = "D6"
             '\\ Get From Store headers.
             nodHeader = docHeader.SelectSingleNode("//StoreDetails/Store")
             ' GetNamedItem returns Nothing for an absent attribute, so a missing attribute
@@ -115,7 +115,7 @@ Public Class DraveTroDetails
             FromDLNumber = nodHeader.Attributes.GetNamedItem("DLNumber").Value
             StoreBrandName = nodHeader.Attributes.GetNamedItem("StoreBrandName").Value
 
-            tblname = "D7"
+            strStep = "D7"
             ' The sender printed on the note is the brand name, or the client name when there
             ' is no brand. The StoreName read above is replaced in both cases.
             If StoreBrandName <> "" Then
@@ -125,7 +125,7 @@ Public Class DraveTroDetails
             End If
 
 
-            tblname = "D8"
+            strStep = "D8"
             strHeaderXML = WHelp.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Me.Print_ToStoreCode)
             If strHeaderXML.Contains("<StoreDetails>") Then
                 docHeader = New XmlDocument
@@ -133,7 +133,7 @@ Public Class DraveTroDetails
             Else
                 Throw New ApplicationException(strHeaderXML & "-ssp_GetStoreDetails4PrintOut")
             End If
-            tblname = "D9"
+            strStep = "D9"
             '\\ Get To Store headers.
             nodHeader = docHeader.SelectSingleNode("//StoreDetails/Store")
             ToAddress1 = nodHeader.Attributes.GetNamedItem("Address1").Value
@@ -146,7 +146,7 @@ Public Class DraveTroDetails
             ToStoreBrandName = nodHeader.Attributes.GetNamedItem("StoreBrandName").Value
 
             Dim objFormHeaderCopy As XmlNode
-            tblname = "D10"
+            strStep = "D10"
             ' Unlike the sender, the receiver falls back to its own store name rather than the
             ' client name.
             If ToStoreBrandName <> "" Then
@@ -156,14 +156,14 @@ Public Class DraveTroDetails
             End If
 
 
-            tblname = "D11"
+            strStep = "D11"
             docResult = New XmlDocument
             docResult.LoadXml(strCopy)
             ' "//" searches the whole document, so the first TransferOut element anywhere is
             ' used.
             objFormHeaderCopy = docResult.DocumentElement.SelectSingleNode("//TransferOutCopy/TransferOut")
 
-            tblname = "D11"
+            strStep = "D11"
             Dim objRTOPrint4Details As New RTOPrint4Details
             objRTOPrint4Details.Parameters("Precision").Value = strPrecision
 
@@ -180,7 +180,7 @@ Public Class DraveTroDetails
 
             objRTOPrint4Details.CellIssueDetails.Text = strRemarks.ToString
 
-            tblname = "D12"
+            strStep = "D12"
             dsData = New DataSet("ProductDetail")
             Dim sr As New StringReader(strData)
             ' The DataSet is built from XML without a schema, so every column is read as text
@@ -193,7 +193,7 @@ Public Class DraveTroDetails
             ' ProductDetail.
             objRTOPrint4Details.DataMember = "ProductDetail"
 
-            tblname = "D13"
+            strStep = "D13"
             Dim TotalMRP As Double
             Dim TotalCostPrice As Double
             Dim dr As DataRow
@@ -204,7 +204,7 @@ Public Class DraveTroDetails
                 TotalMRP = TotalMRP + dr("MRP")
                 TotalCostPrice = TotalCostPrice + dr("ItemCost")
             Next
-            tblname = "D14"
+            strStep = "D14"
             ' Binding paths take the form table.column, so each one depends on the
             ' ProductDetail table and on that column name.
             objRTOPrint4Details.cellSNo.DataBindings.Add("Text", dsData, "ProductDetail.SNo")
@@ -219,12 +219,12 @@ Public Class DraveTroDetails
             objRTOPrint4Details.cellTotalMRP.Text = Format(TotalMRP, "FIXED")
             objRTOPrint4Details.cellTotalPRate.Text = Format(TotalCostPrice, "FIXED")
 
-            tblname = "D15"
+            strStep = "D15"
             objReturn = objRTOPrint4Details
         Catch ex As Exception
             ' Only the message and the step marker survive, for example "Error At: D6 Error :
             ' ...". The original exception type and stack are not kept.
-            Throw New ApplicationException("Error At: " & tblname & " Error : " & ex.Message)
+            Throw New ApplicationException("Error At: " & strStep & " Error : " & ex.Message)
         Finally
             ' The report holds its data in the DataSet, so the connection is closed on both paths.
             If Con IsNot Nothing Then Con.Close()
